@@ -259,7 +259,7 @@ Partial Public Class Form1
 
     End Function
 
-    Private Sub TextBox4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
+    Private Sub TextBox4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox4.TextChanged
 
         ' Keeps only the last 5000 characters; at 5200 the first 200 are dropped.
         If TextBox4.TextLength > 5000 Then
@@ -267,7 +267,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub TextBox5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
+    Private Sub TextBox5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox5.TextChanged
 
         If TextBox5.TextLength > 5000 Then
             TextBox5.Text = TextBox5.Text.Substring(TextBox5.TextLength - 5000)
@@ -275,7 +275,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub TextBox6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
+    Private Sub TextBox6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox6.TextChanged
 
         If TextBox6.TextLength > 5000 Then
             TextBox6.Text = TextBox6.Text.Substring(TextBox6.TextLength - 5000)
