@@ -197,6 +197,7 @@ Partial Public Class Form1
     Private _baud As DBComm.RS232.BaudRates
     Private _data As DBComm.RS232.DataSizes
     Private _parity As DBComm.RS232.Parities
+
     ''' <summary>
     ''' WithEvents lets handlers bind with Handles clauses; assigning a different control to one of
     ''' these fields moves those handlers to it.
