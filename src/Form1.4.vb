@@ -39,7 +39,7 @@ Partial Public Class Form1
         t.Anchor = AnchorStyles.Bottom Or AnchorStyles.Left Or AnchorStyles.Right Or AnchorStyles.Top
         t.ScrollBars = ScrollBars.Both
         OpenFileDialog1.InitialDirectory = HomeDirectory
-        OpenFileDialog1.Filter = "Text File (*.TXT)|*.TXT"
+        OpenFileDialog1.Filter = "Text File (*.TXT)|*.TXT;*.txt"
         OpenFileDialog1.FileName = "Saved Stream"
 
         Dim result As DialogResult = OpenFileDialog1.ShowDialog()
