@@ -74,7 +74,7 @@ Public Class Harness
                                    For Each window As Form In Application.OpenForms.Cast(Of Form).ToList()
                                        If Not window.Modal OrElse Not handled.Add(window) Then Continue For
                                        Dim message As FieldInfo = window.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                       seen.Add(If(message Is Nothing, window.Text, CStr(message?.GetValue(window))))
+                                       seen.Add(If(message Is Nothing, window.Text, CStr(message.GetValue(window))))
                                        timer.Stop()
                                        If answer IsNot Nothing Then answer(window)
                                        If Not window.IsDisposed Then window.Close()
