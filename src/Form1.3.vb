@@ -104,8 +104,9 @@ Partial Public Class Form1
             TextBox7.Text = LineInput(1)
         Catch ex As Exception
             ' Defaults are applied only after a failed read. Fields read before the failure are
-            ' kept unless they are overwritten here. TextBox23 and TextBox1 are not reset here.
-            ComboBox1.SelectedIndex = 0
+            ' kept unless they are overwritten here. TextBox23 and TextBox1 are not reset here. With
+            ' no port found, the port list stays empty and nothing is selected.
+            If ComboBox1.Items.Count > 0 Then ComboBox1.SelectedIndex = 0
             ComboBox2.SelectedIndex = 2
             ComboBox3.SelectedIndex = 1
             ComboBox4.SelectedIndex = 2

@@ -228,9 +228,9 @@ Partial Public Class Form1
 
     Function initialize_port() As Boolean
 
-        ' Takes the port number from the 4th character on; text like "COM3" gives 3. Text that is
-        ' not numeric there makes CInt throw.
-        _port = CInt(Mid(ComboBox1.Text, 4))
+        ' Takes the port number from the 4th character on; text like "COM3" gives 3. With no port
+        ' in the list, it is 0, which no port has, so opening it fails.
+        _port = CInt(Val(Mid(ComboBox1.Text, 4)))
         ' The items in these combo boxes must be RS232 enum values, or CType fails.
         _baud = CType(ComboBox2.SelectedItem, RS232.BaudRates)
         _data = CType(ComboBox3.SelectedItem, RS232.DataSizes)

@@ -24,10 +24,19 @@ Public Class PortTests
     End Sub
 
     <Fact>
-    Public Sub ConnectToAPortThatIsGoneFails()
+    Public Sub StartAndConnectWithAPortThatIsGoneFallBackAndFail()
         Using h As New Harness()
             Dim f = h.Start()
             h.Unplug()
+            h.Press(f.ToolBarButton1)
+            Assert.Equal("FAILED TO OPEN PORT", f.TextBox6.Text)
+            f.Close()
+
+            ' With no port at all, the next start still applies the defaults, and Connect fails the
+            ' same way.
+            f = h.Start()
+            Assert.Empty(f.ComboBox1.Items)
+            Assert.Equal({"1200", "8", "None", "0.5", "1"}, {f.ComboBox2.Text, f.ComboBox3.Text, f.ComboBox4.Text, f.ComboBox7.Text, f.TextBox7.Text})
             h.Press(f.ToolBarButton1)
             Assert.Equal("FAILED TO OPEN PORT", f.TextBox6.Text)
         End Using
