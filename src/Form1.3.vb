@@ -283,8 +283,8 @@ Partial Public Class Form1
         textbox3.Text = convert_to_Dec(DataStream)
 
         ' The counter grows by the TextBox7 value, not by 1. With "1" it rises by 1 per send. It
-        ' still grows when the stream is empty or the write fails.
-        counter = counter + CInt(TextBox7.Text)
+        ' still grows when the stream is empty or the write fails. An empty box adds 0.
+        counter = counter + CInt(Val(TextBox7.Text))
         Me.Label59.Text = CStr(counter)
 
 
@@ -354,7 +354,7 @@ Partial Public Class Form1
                 TextBox2.Text = convert_to_ASCII(DataStream)
                 textbox3.Text = convert_to_Dec(DataStream)
 
-                counter = counter + CInt(TextBox7.Text)
+                counter = counter + CInt(Val(TextBox7.Text))
                 Me.Label59.Text = CStr(counter)
 
                 '-----------------------------------------------------------------------

@@ -579,8 +579,7 @@ Partial Public Class Form1
     End Function
 
     ''' <summary>
-    ''' All eight blocks are built before any tag is replaced. An empty numeric box makes CInt throw
-    ''' even when the template uses no tag that needs it.
+    ''' All eight blocks are built before any tag is replaced. An empty numeric box counts as 0.
     ''' </summary>
     Function check_Toledo(ByVal MStr As String) As String
         Dim TEMP_STR As String = MStr
@@ -599,26 +598,26 @@ Partial Public Class Form1
         TOL1 = Chr(1) & _
         ComboBox5.Text.Substring(0, 1) & _
         ComboBox8.Text.Substring(0, 2) & _
-        (Format(CInt(TextBox8.Text), "####00")).PadLeft(6) & _
-        (Format(CInt(TextBox9.Text), "####00")).PadLeft(6) & Chr(13)
+        (Format(CInt(Val(TextBox8.Text)), "####00")).PadLeft(6) & _
+        (Format(CInt(Val(TextBox9.Text)), "####00")).PadLeft(6) & Chr(13)
 
         TOL2 = Chr(2) & _
         ComboBox10.Text.Substring(0, 1) & _
         ComboBox9.Text.Substring(0, 2) & _
-        (Format(CInt(TextBox11.Text), "####00")).PadLeft(6) & _
-        (Format(CInt(TextBox10.Text), "####00")).PadLeft(6) & Chr(13)
+        (Format(CInt(Val(TextBox11.Text)), "####00")).PadLeft(6) & _
+        (Format(CInt(Val(TextBox10.Text)), "####00")).PadLeft(6) & Chr(13)
 
         TOL3 = Chr(3) & _
         ComboBox12.Text.Substring(0, 1) & _
         ComboBox11.Text.Substring(0, 2) & _
-        (Format(CInt(TextBox13.Text), "####00")).PadLeft(6) & _
-        (Format(CInt(TextBox12.Text), "####00")).PadLeft(6) & Chr(13)
+        (Format(CInt(Val(TextBox13.Text)), "####00")).PadLeft(6) & _
+        (Format(CInt(Val(TextBox12.Text)), "####00")).PadLeft(6) & Chr(13)
 
         TOL5 = Chr(5) & _
         ComboBox14.Text.Substring(0, 1) & _
         ComboBox13.Text.Substring(0, 2) & _
-        (Format(CInt(TextBox15.Text), "####00")).PadLeft(6) & _
-        (Format(CInt(TextBox14.Text), "####00")).PadLeft(6) & Chr(13)
+        (Format(CInt(Val(TextBox15.Text)), "####00")).PadLeft(6) & _
+        (Format(CInt(Val(TextBox14.Text)), "####00")).PadLeft(6) & Chr(13)
 
         ' The text boxes are copied as typed and padded to widths 9 and 8. Longer text is not cut.
         XTOL1 = Chr(2) & ComboBox15.Text.Substring(0, 1) & _

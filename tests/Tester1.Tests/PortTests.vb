@@ -73,6 +73,16 @@ Public Class PortTests
             Dim stopped = h.Counter
             Assert.Equal("", h.Received(600))
             Assert.Equal(stopped, h.Counter)
+
+            ' An emptied Increment Amount adds 0, and the sending goes on.
+            f.TextBox7.Text = ""
+            h.Press(f.ToolBarButton4)
+            sent = h.Received(800)
+            h.Press(f.ToolBarButton10)
+            streams = sent.Split({vbCr}, StringSplitOptions.RemoveEmptyEntries)
+            Assert.InRange(streams.Length, 2, 4)
+            Assert.All(streams, Sub(stream) Assert.Equal(CStr(stopped).PadLeft(4), stream))
+            Assert.Equal(stopped, h.Counter)
         End Using
     End Sub
 

@@ -22,6 +22,14 @@ Public Class StreamTests
             h.Press(f.ToolBarButton9)
             Assert.Equal("", h.Received(300))
             Assert.Equal(3, h.Counter)
+
+            ' An emptied Increment Amount or Toledo number counts as 0.
+            f.TextBox1.Text = "<COUNTER><TOL1>"
+            f.TextBox7.Text = ""
+            f.TextBox9.Text = ""
+            h.Press(f.ToolBarButton9)
+            Assert.Equal("     3" & ChrW(1) & """  111111    00" & vbCr, h.Received(500))
+            Assert.Equal(3, h.Counter)
         End Using
     End Sub
 
