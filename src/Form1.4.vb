@@ -19,7 +19,7 @@ Partial Public Class Form1
         ' Cancel keeps the default name, which has no ".txt", so it lands in the message branch.
         ' ".txt" anywhere in the name passes the check.
         If SaveFileDialog1.FileName.ToLower.IndexOf(".txt") <> -1 Then
-            SaveStream(SaveFileDialog1.FileName)
+            If Not SaveStream(SaveFileDialog1.FileName) Then MsgBox("File not saved!  The file could not be written")
         Else
             MsgBox("File not saved!  Action may have been cancelled or the incorrect extension entered")
         End If

@@ -70,13 +70,21 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub SaveRefusesANameWithoutTxt()
+    Public Sub SaveRefusesANameWithoutTxtOrAFileItCannotWrite()
         Using h As New Harness()
             Dim f = h.Start()
             Dim shown = Harness.Dialogs(Sub() f.MenuItem10.PerformClick(), Sub(d) If d.Text = "Save As" Then Harness.Choose(d, "mine.dat"))
 
             Assert.Equal("File not saved!  Action may have been cancelled or the incorrect extension entered", shown.Last())
             Assert.False(File.Exists(Path.Combine("Saved Streams", "mine.dat")))
+
+            ' A file that another program holds open is not written, and the message says so; the test
+            ' answers the question whether to replace it beforehand.
+            Using locked As New FileStream(Path.Combine("Saved Streams", "locked.txt"), FileMode.Create, FileAccess.Write, FileShare.None)
+                f.SaveFileDialog1.OverwritePrompt = False
+                shown = Harness.Dialogs(Sub() f.MenuItem10.PerformClick(), Sub(d) If d.Text = "Save As" Then Harness.Choose(d, "locked.txt"))
+            End Using
+            Assert.Equal("File not saved!  The file could not be written", shown.Last())
         End Using
     End Sub
 
