@@ -111,7 +111,7 @@ Partial Public Class Form1
     ''' During autolearn each setting gets a window of 10 events. Only events with code 2 count
     ''' toward its score.
     ''' </summary>
-    Private Sub oCP_OnComm(ByVal sender As Object, ByVal e As CommEventArgs) Handles _rs232.OnComm
+    Private Sub _rs232_OnComm(ByVal sender As Object, ByVal e As CommEventArgs) Handles _rs232.OnComm
         last_event = e.Event
         If autolearn Then
             auto_count = auto_count + 1
