@@ -292,7 +292,7 @@ Partial Public Class Form1
         '-----------------------------------------
         Try
             ' The bytes are ASCII, so any character above 127 is sent as "?".
-            If DataStream <> "" Then _rs232.Output(UTF8Encoding.ASCII.GetBytes(DataStream))
+            If DataStream <> "" Then _rs232.Output(Encoding.ASCII.GetBytes(DataStream))
         Catch ex As Exception
             TextBox6.Text = "CAN'T WRITE TO PORT"
         End Try
@@ -359,7 +359,7 @@ Partial Public Class Form1
 
                 '-----------------------------------------------------------------------
                 Try
-                    If DataStream <> "" Then _rs232.Output(UTF8Encoding.ASCII.GetBytes(DataStream))
+                    If DataStream <> "" Then _rs232.Output(Encoding.ASCII.GetBytes(DataStream))
                 Catch ex As Exception
                     TextBox6.Text = "CAN'T WRITE TO PORT"
                 End Try
